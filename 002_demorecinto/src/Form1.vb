@@ -1,0 +1,192 @@
+Public Class Form1
+
+    Private dataFolio As DataTable
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        'Agregar una nueva fila al datagrid cuando le den click al boton de "Agregar"
+        If dataFolio Is Nothing Then
+            dataFolio = New DataTable
+            dataFolio.Columns.Add("NumFolio")
+            ' Each column gets its own unique constraint, so a row whose value in any single
+            ' column matches an earlier row throws ConstraintException and is dropped by the Catch
+            ' below.
+            dataFolio.Constraints.Add("constrait1", dataFolio.Columns("NumFolio"), True)
+
+
+            dataFolio.Columns.Add("Recinto")
+            dataFolio.Constraints.Add("constrait4", dataFolio.Columns("Recinto"), True)
+
+
+            dataFolio.Columns.Add("Circuitos")
+            dataFolio.Constraints.Add("constrait6", dataFolio.Columns("Circuitos"), True)
+
+            dataFolio.Columns.Add("TipoTrafico")
+            dataFolio.Constraints.Add("constrait7", dataFolio.Columns("TipoTrafico"), True)
+
+            dataFolio.Columns.Add("FechaCreacion")
+            dataFolio.Constraints.Add("constrait8", dataFolio.Columns("FechaCreacion"), True)
+
+            dataFolio.Columns.Add("Buque")
+            dataFolio.Constraints.Add("constrait9", dataFolio.Columns("Buque"), True)
+
+            dataFolio.Columns.Add("Conocimiento")
+            dataFolio.Constraints.Add("constrait10", dataFolio.Columns("Conocimiento"), True)
+
+            dataFolio.Columns.Add("Pedimento")
+            dataFolio.Constraints.Add("constrait12", dataFolio.Columns("Pedimento"), True)
+
+            dataFolio.Columns.Add("FechaArt23")
+            dataFolio.Constraints.Add("constrait13", dataFolio.Columns("FechaArt23"), True)
+
+            dataFolio.Columns.Add("FechaHoraProgramada")
+            dataFolio.Constraints.Add("constrait14", dataFolio.Columns("FechaHoraProgramada"), True)
+
+            dataFolio.Columns.Add("DestinoOrigen")
+            dataFolio.Constraints.Add("constrait15", dataFolio.Columns("DestinoOrigen"), True)
+
+            dataFolio.Columns.Add("Observaciones")
+            dataFolio.Constraints.Add("constrait16", dataFolio.Columns("Observaciones"), True)
+
+            dataFolio.Columns.Add("ServicioExtraordinario")
+            dataFolio.Constraints.Add("constrait17", dataFolio.Columns("ServicioExtraordinario"), True)
+
+            dataFolio.Columns.Add("PatenteAduanal")
+            dataFolio.Constraints.Add("constrait19", dataFolio.Columns("PatenteAduanal"), True)
+        End If
+        Try
+            Dim newRow As DataRow = dataFolio.NewRow()
+            newRow.Item("NumFolio") = txtNumFolio.Text
+            ' Takes the first three characters of the folio, e.g. "123456" gives "123". A folio
+            ' shorter than three characters throws here, so no row is added.
+            newRow.Item("Recinto") = txtNumFolio.Text.Substring(0, 3) 'suponiendo que los 3 primeros números del folio corresponden al tipo de aduana
+            newRow.Item("Circuitos") = txtCircuitos.Text
+            newRow.Item("TipoTrafico") = txtTrafico.Text
+            ' Stored as text in the current culture's date format. CDate reads it back in
+            ' cmdGuardar, so both steps must run under the same culture.
+            newRow.Item("FechaCreacion") = DateAndTime.Today.ToString
+            newRow.Item("Buque") = txtBuque.Text
+            newRow.Item("Conocimiento") = txtConocimiento.Text
+            newRow.Item("Pedimento") = txtPedimento.Text
+            newRow.Item("FechaArt23") = txtFecArt23.Text
+            newRow.Item("FechaHoraProgramada") = txtFecHoraProg.Text
+            newRow.Item("DestinoOrigen") = txtDestOri.Text
+            newRow.Item("Observaciones") = txtObservaciones.Text
+            newRow.Item("ServicioExtraordinario") = txtServicioE.Text
+            newRow.Item("PatenteAduanal") = txtPatente.Text
+
+
+            ' Any failure before this line leaves the table unchanged and shows no message to the
+            ' user.
+            dataFolio.Rows.Add(newRow)
+        Catch ex As Exception
+            'error al agregar folio
+        End Try
+
+        ' Rebinding on every click also shows the grid when the first add failed but the table was
+        ' still created.
+        DataGridView2.DataSource = dataFolio
+
+    End Sub
+
+    ''' <summary>
+    ''' Precondition: at least one folio must have been added, otherwise dataFolio is Nothing and
+    ''' this handler fails before anything is sent.
+    ''' </summary>
+    Private Sub cmdGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGuardar.Click
+        'Notificar Arribo
+        'El folio, el número de control, la patente, la inscripción del Agente aduanal o apoderado autorizado, el trafico
+        'los circuitos y la fechas en los que la mercancía está autorizada en el sistema automatizado de selección
+        Dim mClient As New wsrecintos.recintoSoapClient
+        Dim mRequest As New wsrecintos.RequestNotificaArriboTransporte
+
+        mRequest.Operaciones = New wsrecintos.Operacion
+        mRequest.Operaciones.IdOperacion = txtIdOperacion.Text
+
+        mRequest.Chofer = New wsrecintos.Operador
+
+        mRequest.Chofer.NombreOperador = txtNombre.Text
+        mRequest.Chofer.ApaternoOperador = txtApaterno.Text
+        mRequest.Chofer.AmaternoOperador = txtAmaterno.Text
+        mRequest.Chofer.FechaNacOperador = txtFecNacOp.Text
+        mRequest.Chofer.CURPOperador = txtCurp.Text
+        mRequest.Chofer.NSSOperador = txtNss.Text
+        mRequest.Chofer.NumLicOperador = txtNumLic.Text
+        mRequest.Chofer.FecVenLicOperador = txtVencLic.Text
+        mRequest.Chofer.TipoLicOperador = txtTipoLic.Text
+        mRequest.Chofer.Tag_RFID = txtTagOperador.Text
+
+        mRequest.Camion = New wsrecintos.Transporte
+        mRequest.Camion.NumEconomico = txtNumEconomico.Text
+        mRequest.Camion.PlacaCamion = txtPlaca.Text
+        mRequest.Camion.Num_Serie = txtNumSerie.Text
+        mRequest.Camion.NumMotor = txtNumMotor.Text
+        mRequest.Camion.Marca = txtMarcaCamion.Text
+        mRequest.Camion.TipoCamion = txtTipoCamion.Text
+        mRequest.Camion.Año = txtAnio.Text
+        mRequest.Camion.Color = txtColor.Text
+        mRequest.Camion.Propietario = txtPropietario.Text
+        mRequest.Camion.NumPoliza = txtNumPoliza.Text
+        ' Runs outside the Try, so text that is not a date raises an unhandled exception instead
+        ' of a message box.
+        mRequest.Camion.FecVenPol = CDate(txtVencPoliza.Text)
+        mRequest.Camion.TagRFID = txtTagCamion.Text
+
+        Dim mResponse As New wsrecintos.ResponseNotificaArriboTransporte
+
+        ' Sizes the array to exactly one entry per grid row, e.g. 3 rows give indices 0 to 2.
+        ReDim mRequest.Folio(dataFolio.Rows.Count - 1)
+
+        For i As Integer = 0 To dataFolio.Rows.Count - 1
+            mRequest.Folio(i) = New wsrecintos.Folios
+
+            mRequest.Folio(i).Buque = CStr(dataFolio(i).Item("Buque"))
+            ' The grid stores Circuitos as text. A non-numeric value fails here, outside the Try,
+            ' before the request is sent.
+            mRequest.Folio(i).Circuitos = CInt(dataFolio(i).Item("Circuitos"))
+            mRequest.Folio(i).Conocimiento = CStr(dataFolio(i).Item("Conocimiento"))
+            mRequest.Folio(i).DestinoOrigen = CStr(dataFolio(i).Item("DestinoOrigen"))
+            mRequest.Folio(i).FechaArt23 = CStr(dataFolio(i).Item("FechaArt23"))
+            mRequest.Folio(i).FechaCreacion = CDate(dataFolio(i).Item("FechaCreacion"))
+            mRequest.Folio(i).FechaHoraProgramada = CStr(dataFolio(i).Item("FechaHoraProgramada"))
+            mRequest.Folio(i).NumFolio = CStr(dataFolio(i).Item("NumFolio"))
+            mRequest.Folio(i).Observaciones = CStr(dataFolio(i).Item("Observaciones"))
+            mRequest.Folio(i).PatenteAduanal = CStr(dataFolio(i).Item("PatenteAduanal"))
+            mRequest.Folio(i).Pedimento = CStr(dataFolio(i).Item("Pedimento"))
+            mRequest.Folio(i).Recinto = CStr(dataFolio(i).Item("Recinto"))
+            mRequest.Folio(i).ServicioExtraordinario = CStr(dataFolio(i).Item("ServicioExtraordinario"))
+            mRequest.Folio(i).TipoTrafico = CStr(dataFolio(i).Item("TipoTrafico"))
+        Next
+
+        ' Only the service call is guarded. Transport or service errors are shown by their message
+        ' text.
+        Try
+
+            mResponse = mClient.NotificaArriboTransporte(mRequest)
+
+            MsgBox(mResponse.Mensaje)
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        End Try
+    End Sub
+
+    Public Structure DetFolios
+        Dim NumFolio As String
+        Dim Recinto As String
+        Dim Regimen As String
+        Dim Circuitos As Integer
+        Dim TipoTrafico As String
+        Dim FechaCreacion As Date
+        Dim Buque As String
+        Dim Conocimiento As String
+        Dim Pedimento As String
+        Dim FechaArt23 As String
+        Dim FechaHoraProgramada As String
+        Dim DestinoOrigen As String
+        Dim Observaciones As String
+        Dim ServicioExtraordinario As String
+        Dim PatenteAduanal As String
+    End Structure
+
+End Class
