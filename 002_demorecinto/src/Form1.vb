@@ -139,22 +139,22 @@ Public Class Form1
         For i As Integer = 0 To dataFolio.Rows.Count - 1
             mRequest.Folio(i) = New wsrecintos.Folios
 
-            mRequest.Folio(i).Buque = CStr(dataFolio(i).Item("Buque"))
+            mRequest.Folio(i).Buque = CStr(dataFolio.Rows(i).Item("Buque"))
             ' The grid stores Circuitos as text. A non-numeric value fails here, outside the Try,
             ' before the request is sent.
-            mRequest.Folio(i).Circuitos = CInt(dataFolio(i).Item("Circuitos"))
-            mRequest.Folio(i).Conocimiento = CStr(dataFolio(i).Item("Conocimiento"))
-            mRequest.Folio(i).DestinoOrigen = CStr(dataFolio(i).Item("DestinoOrigen"))
-            mRequest.Folio(i).FechaArt23 = CStr(dataFolio(i).Item("FechaArt23"))
-            mRequest.Folio(i).FechaCreacion = CDate(dataFolio(i).Item("FechaCreacion"))
-            mRequest.Folio(i).FechaHoraProgramada = CStr(dataFolio(i).Item("FechaHoraProgramada"))
-            mRequest.Folio(i).NumFolio = CStr(dataFolio(i).Item("NumFolio"))
-            mRequest.Folio(i).Observaciones = CStr(dataFolio(i).Item("Observaciones"))
-            mRequest.Folio(i).PatenteAduanal = CStr(dataFolio(i).Item("PatenteAduanal"))
-            mRequest.Folio(i).Pedimento = CStr(dataFolio(i).Item("Pedimento"))
-            mRequest.Folio(i).Recinto = CStr(dataFolio(i).Item("Recinto"))
-            mRequest.Folio(i).ServicioExtraordinario = CStr(dataFolio(i).Item("ServicioExtraordinario"))
-            mRequest.Folio(i).TipoTrafico = CStr(dataFolio(i).Item("TipoTrafico"))
+            mRequest.Folio(i).Circuitos = CInt(dataFolio.Rows(i).Item("Circuitos"))
+            mRequest.Folio(i).Conocimiento = CStr(dataFolio.Rows(i).Item("Conocimiento"))
+            mRequest.Folio(i).DestinoOrigen = CStr(dataFolio.Rows(i).Item("DestinoOrigen"))
+            mRequest.Folio(i).FechaArt23 = CStr(dataFolio.Rows(i).Item("FechaArt23"))
+            mRequest.Folio(i).FechaCreacion = CDate(dataFolio.Rows(i).Item("FechaCreacion"))
+            mRequest.Folio(i).FechaHoraProgramada = CStr(dataFolio.Rows(i).Item("FechaHoraProgramada"))
+            mRequest.Folio(i).NumFolio = CStr(dataFolio.Rows(i).Item("NumFolio"))
+            mRequest.Folio(i).Observaciones = CStr(dataFolio.Rows(i).Item("Observaciones"))
+            mRequest.Folio(i).PatenteAduanal = CStr(dataFolio.Rows(i).Item("PatenteAduanal"))
+            mRequest.Folio(i).Pedimento = CStr(dataFolio.Rows(i).Item("Pedimento"))
+            mRequest.Folio(i).Recinto = CStr(dataFolio.Rows(i).Item("Recinto"))
+            mRequest.Folio(i).ServicioExtraordinario = CStr(dataFolio.Rows(i).Item("ServicioExtraordinario"))
+            mRequest.Folio(i).TipoTrafico = CStr(dataFolio.Rows(i).Item("TipoTrafico"))
         Next
 
         ' Only the service call is guarded. Transport or service errors are shown by their message
