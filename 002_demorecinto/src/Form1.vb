@@ -7,51 +7,37 @@ Public Class Form1
         If dataFolio Is Nothing Then
             dataFolio = New DataTable
             dataFolio.Columns.Add("NumFolio")
-            ' Each column gets its own unique constraint, so a row whose value in any single
-            ' column matches an earlier row throws ConstraintException and is dropped by the Catch
-            ' below.
+            ' NumFolio is the table's primary key, so a folio number already listed throws
+            ' ConstraintException and is dropped by the Catch below.
             dataFolio.Constraints.Add("constrait1", dataFolio.Columns("NumFolio"), True)
 
 
             dataFolio.Columns.Add("Recinto")
-            dataFolio.Constraints.Add("constrait4", dataFolio.Columns("Recinto"), True)
 
 
             dataFolio.Columns.Add("Circuitos")
-            dataFolio.Constraints.Add("constrait6", dataFolio.Columns("Circuitos"), True)
 
             dataFolio.Columns.Add("TipoTrafico")
-            dataFolio.Constraints.Add("constrait7", dataFolio.Columns("TipoTrafico"), True)
 
             dataFolio.Columns.Add("FechaCreacion")
-            dataFolio.Constraints.Add("constrait8", dataFolio.Columns("FechaCreacion"), True)
 
             dataFolio.Columns.Add("Buque")
-            dataFolio.Constraints.Add("constrait9", dataFolio.Columns("Buque"), True)
 
             dataFolio.Columns.Add("Conocimiento")
-            dataFolio.Constraints.Add("constrait10", dataFolio.Columns("Conocimiento"), True)
 
             dataFolio.Columns.Add("Pedimento")
-            dataFolio.Constraints.Add("constrait12", dataFolio.Columns("Pedimento"), True)
 
             dataFolio.Columns.Add("FechaArt23")
-            dataFolio.Constraints.Add("constrait13", dataFolio.Columns("FechaArt23"), True)
 
             dataFolio.Columns.Add("FechaHoraProgramada")
-            dataFolio.Constraints.Add("constrait14", dataFolio.Columns("FechaHoraProgramada"), True)
 
             dataFolio.Columns.Add("DestinoOrigen")
-            dataFolio.Constraints.Add("constrait15", dataFolio.Columns("DestinoOrigen"), True)
 
             dataFolio.Columns.Add("Observaciones")
-            dataFolio.Constraints.Add("constrait16", dataFolio.Columns("Observaciones"), True)
 
             dataFolio.Columns.Add("ServicioExtraordinario")
-            dataFolio.Constraints.Add("constrait17", dataFolio.Columns("ServicioExtraordinario"), True)
 
             dataFolio.Columns.Add("PatenteAduanal")
-            dataFolio.Constraints.Add("constrait19", dataFolio.Columns("PatenteAduanal"), True)
         End If
         Try
             Dim newRow As DataRow = dataFolio.NewRow()
