@@ -38,6 +38,66 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub GuardarMuestraLaRespuestaDelRecinto()
+        Dim direccion As Uri = New wsrecintos.recintoSoapClient().Endpoint.Address.Uri
+        Using host As New ServiceHost(GetType(recinto.ServicioRecinto), direccion)
+            host.AddServiceEndpoint(GetType(wsrecintos.recintoSoap), New BasicHttpBinding(), "")
+            host.Open()
+            Using f As New demorecinto.Form1
+                f.Show()
+                EscribirAviso(f)
+                Agregar(f, "123456")
+                Agregar(f, "456789")
+                Dim mensaje As String = Guardar(f)
+                For Each dato In {"OP-7", "ABC123", "Juan Perez", "123456", "456789"}
+                    Assert.Contains(dato, mensaje)
+                Next
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GuardarSinServicioMuestraElErrorDeLaLlamadaYSigue()
+        Dim llamada As Exception = Assert.ThrowsAny(Of Exception)(
+            Function() New wsrecintos.recintoSoapClient().NotificaArriboTransporte(New wsrecintos.RequestNotificaArriboTransporte))
+        Using f As New demorecinto.Form1
+            f.Show()
+            EscribirAviso(f)
+            Agregar(f, "123456")
+            Assert.Equal(llamada.Message, Guardar(f))
+            Assert.True(f.Visible)
+        End Using
+    End Sub
+
+    ' Escribe la operacion, el operador y la unidad, con su vencimiento de poliza.
+    Private Sub EscribirAviso(f As demorecinto.Form1)
+        f.txtIdOperacion.Text = "OP-7"
+        f.txtNombre.Text = "Juan"
+        f.txtApaterno.Text = "Perez"
+        f.txtPlaca.Text = "ABC123"
+        f.txtVencPoliza.Text = "2027-06-30"
+    End Sub
+
+    ' Da click en Guardar; un Timer cierra el MsgBox (bajo Mono, uno de Application.OpenForms) y
+    ' devuelve su texto.
+    Private Function Guardar(f As demorecinto.Form1) As String
+        Dim texto As String = Nothing
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick,
+                Sub()
+                    Dim caja As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(c) c IsNot f)
+                    If caja Is Nothing Then Return
+                    reloj.Stop()
+                    texto = CStr(caja.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(caja))
+                    caja.Close()
+                End Sub
+            reloj.Start()
+            f.cmdGuardar.PerformClick()
+        End Using
+        Return texto
+    End Function
+
     ' Escribe un folio con los mismos Circuitos, Trafico y Patente vacia, y da click en Agregar.
     Private Sub Agregar(f As demorecinto.Form1, numFolio As String)
         f.txtNumFolio.Text = numFolio
