@@ -2,7 +2,7 @@
 ' project's own contract recintoSoap and answers each NotificaArriboTransporte with Codigo 0, a
 ' Mensaje built from what it received and the time it received it.
 '
-' Uso: mono recinto.exe [direccion]. Without an address it listens at the endpoint address of
+' Run as: mono recinto.exe [address]. Without an address it listens at the endpoint address of
 ' 002_demorecinto's App.config.
 
 Public Class ServicioRecinto
