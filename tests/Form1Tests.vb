@@ -71,7 +71,7 @@ Public Class Form1Tests
     End Sub
 
     ' Escribe la operacion, el operador y la unidad, con su vencimiento de poliza.
-    Private Sub EscribirAviso(f As demorecinto.Form1)
+    Private Sub EscribirAviso(ByVal f As demorecinto.Form1)
         f.txtIdOperacion.Text = "OP-7"
         f.txtNombre.Text = "Juan"
         f.txtApaterno.Text = "Perez"
@@ -81,7 +81,7 @@ Public Class Form1Tests
 
     ' Da click en Guardar; un Timer cierra el MsgBox (bajo Mono, uno de Application.OpenForms) y
     ' devuelve su texto.
-    Private Function Guardar(f As demorecinto.Form1) As String
+    Private Function Guardar(ByVal f As demorecinto.Form1) As String
         Dim texto As String = Nothing
         Using reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick,
@@ -99,7 +99,7 @@ Public Class Form1Tests
     End Function
 
     ' Escribe un folio con los mismos Circuitos, Trafico y Patente vacia, y da click en Agregar.
-    Private Sub Agregar(f As demorecinto.Form1, numFolio As String)
+    Private Sub Agregar(ByVal f As demorecinto.Form1, ByVal numFolio As String)
         f.txtNumFolio.Text = numFolio
         f.txtCircuitos.Text = "2"
         f.txtTrafico.Text = "M"
