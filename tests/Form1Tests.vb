@@ -33,6 +33,7 @@ Public Class Form1Tests
             Agregar(f, "123456")
             Agregar(f, "123456")
             Agregar(f, "12")
+            Agregar(f, "789012", "")
             Dim tabla = CType(f.DataGridView2.DataSource, DataTable)
             Assert.Equal(1, tabla.Rows.Count)
         End Using
@@ -58,6 +59,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub GuardarSinFolioOSinVencimientoDePolizaLoDiceYSigue()
+        Using f As New demorecinto.Form1
+            f.Show()
+            EscribirAviso(f)
+            Assert.Equal("Agregue al menos un folio", Guardar(f))
+            Agregar(f, "12")
+            Assert.Equal("Agregue al menos un folio", Guardar(f))
+            Agregar(f, "123456")
+            f.txtVencPoliza.Text = ""
+            Assert.Equal("Vencimiento Poliza no es una fecha", Guardar(f))
+            Assert.True(f.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GuardarSinServicioMuestraElErrorDeLaLlamadaYSigue()
         Dim llamada As Exception = Assert.ThrowsAny(Of Exception)(
             Function() New wsrecintos.recintoSoapClient().NotificaArriboTransporte(New wsrecintos.RequestNotificaArriboTransporte))
@@ -79,9 +95,13 @@ Public Class Form1Tests
         f.txtVencPoliza.Text = "2027-06-30"
     End Sub
 
-    ' Da click en Guardar; un Timer cierra el MsgBox (bajo Mono, uno de Application.OpenForms) y
-    ' devuelve su texto.
     Private Function Guardar(ByVal f As demorecinto.Form1) As String
+        Return Clic(f, f.cmdGuardar)
+    End Function
+
+    ' Da click en el boton; un Timer cierra el MsgBox (bajo Mono, uno de Application.OpenForms) y
+    ' devuelve su texto, o Nothing si no hubo MsgBox.
+    Private Function Clic(ByVal f As demorecinto.Form1, ByVal boton As Button) As String
         Dim texto As String = Nothing
         Using reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick,
@@ -93,17 +113,17 @@ Public Class Form1Tests
                     caja.Close()
                 End Sub
             reloj.Start()
-            f.cmdGuardar.PerformClick()
+            boton.PerformClick()
         End Using
         Return texto
     End Function
 
-    ' Escribe un folio con los mismos Circuitos, Trafico y Patente vacia, y da click en Agregar.
-    Private Sub Agregar(ByVal f As demorecinto.Form1, ByVal numFolio As String)
+    ' Escribe un folio con sus Circuitos, el mismo Trafico y Patente vacia, y da click en Agregar.
+    Private Sub Agregar(ByVal f As demorecinto.Form1, ByVal numFolio As String, Optional ByVal circuitos As String = "2")
         f.txtNumFolio.Text = numFolio
-        f.txtCircuitos.Text = "2"
+        f.txtCircuitos.Text = circuitos
         f.txtTrafico.Text = "M"
-        f.Button6.PerformClick()
+        Clic(f, f.Button6)
     End Sub
 
 End Class

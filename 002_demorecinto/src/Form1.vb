@@ -8,7 +8,7 @@ Public Class Form1
             dataFolio = New DataTable
             dataFolio.Columns.Add("NumFolio")
             ' NumFolio is the table's primary key, so a folio number already listed throws
-            ' ConstraintException and is dropped by the Catch below.
+            ' ConstraintException and is shown by the Catch below.
             dataFolio.Constraints.Add("constrait1", dataFolio.Columns("NumFolio"), True)
 
 
@@ -45,7 +45,7 @@ Public Class Form1
             ' Takes the first three characters of the folio, e.g. "123456" gives "123". A folio
             ' shorter than three characters throws here, so no row is added.
             newRow.Item("Recinto") = txtNumFolio.Text.Substring(0, 3) 'suponiendo que los 3 primeros números del folio corresponden al tipo de aduana
-            newRow.Item("Circuitos") = txtCircuitos.Text
+            newRow.Item("Circuitos") = CInt(txtCircuitos.Text)
             newRow.Item("TipoTrafico") = txtTrafico.Text
             ' Stored as text in the current culture's date format. CDate reads it back in
             ' cmdGuardar, so both steps must run under the same culture.
@@ -61,11 +61,12 @@ Public Class Form1
             newRow.Item("PatenteAduanal") = txtPatente.Text
 
 
-            ' Any failure before this line leaves the table unchanged and shows no message to the
+            ' Any failure before this line leaves the table unchanged and shows its message to the
             ' user.
             dataFolio.Rows.Add(newRow)
         Catch ex As Exception
             'error al agregar folio
+            MsgBox(ex.Message)
         End Try
 
         ' Rebinding on every click also shows the grid when the first add failed but the table was
@@ -75,10 +76,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Precondition: at least one folio must have been added, otherwise dataFolio is Nothing and
-    ''' this handler fails before anything is sent.
+    ''' With no folio listed, or a policy expiry that is not a date, it says so and sends nothing.
     ''' </summary>
     Private Sub cmdGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGuardar.Click
+        If dataFolio Is Nothing OrElse dataFolio.Rows.Count = 0 Then
+            MsgBox("Agregue al menos un folio")
+            Exit Sub
+        End If
         'Notificar Arribo
         'El folio, el número de control, la patente, la inscripción del Agente aduanal o apoderado autorizado, el trafico
         'los circuitos y la fechas en los que la mercancía está autorizada en el sistema automatizado de selección
@@ -112,8 +116,10 @@ Public Class Form1
         mRequest.Camion.Color = txtColor.Text
         mRequest.Camion.Propietario = txtPropietario.Text
         mRequest.Camion.NumPoliza = txtNumPoliza.Text
-        ' Runs outside the Try, so text that is not a date raises an unhandled exception instead
-        ' of a message box.
+        If Not IsDate(txtVencPoliza.Text) Then
+            MsgBox("Vencimiento Poliza no es una fecha")
+            Exit Sub
+        End If
         mRequest.Camion.FecVenPol = CDate(txtVencPoliza.Text)
         mRequest.Camion.TagRFID = txtTagCamion.Text
 
@@ -126,8 +132,7 @@ Public Class Form1
             mRequest.Folio(i) = New wsrecintos.Folios
 
             mRequest.Folio(i).Buque = CStr(dataFolio.Rows(i).Item("Buque"))
-            ' The grid stores Circuitos as text. A non-numeric value fails here, outside the Try,
-            ' before the request is sent.
+            ' Agregar lists only a whole number of Circuitos, so CInt reads it back here.
             mRequest.Folio(i).Circuitos = CInt(dataFolio.Rows(i).Item("Circuitos"))
             mRequest.Folio(i).Conocimiento = CStr(dataFolio.Rows(i).Item("Conocimiento"))
             mRequest.Folio(i).DestinoOrigen = CStr(dataFolio.Rows(i).Item("DestinoOrigen"))
@@ -144,15 +149,17 @@ Public Class Form1
         Next
 
         ' Only the service call is guarded. Transport or service errors are shown by their message
-        ' text.
+        ' text. The client is closed after the answer, or aborted on an error.
         Try
 
             mResponse = mClient.NotificaArriboTransporte(mRequest)
 
             MsgBox(mResponse.Mensaje)
+            mClient.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            mClient.Abort()
 
         End Try
     End Sub
