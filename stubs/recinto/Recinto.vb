@@ -3,7 +3,7 @@
 ' Mensaje built from what it received and the time it received it.
 '
 ' Run as: mono recinto.exe [address]. Without an address it listens at the endpoint address of
-' 002_demorecinto's App.config.
+' demorecinto/App.config.
 
 Public Class ServicioRecinto
     Implements recintoSoap
