@@ -27,7 +27,7 @@ Partial Class Form1
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.txtIdOperacion = New System.Windows.Forms.TextBox()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtUrl = New System.Windows.Forms.TextBox()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
@@ -83,8 +83,8 @@ Partial Class Form1
         Me.txtNumEconomico = New System.Windows.Forms.TextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.cmdAgregar = New System.Windows.Forms.Button()
+        Me.dgvFolios = New System.Windows.Forms.DataGridView()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtObservaciones = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -120,14 +120,14 @@ Partial Class Form1
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
-        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvFolios, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupBox0
         '
         Me.GroupBox0.Controls.Add(Me.cmdGuardar)
         Me.GroupBox0.Controls.Add(Me.GroupBox2)
-        Me.GroupBox0.Controls.Add(Me.TextBox1)
+        Me.GroupBox0.Controls.Add(Me.txtUrl)
         Me.GroupBox0.Controls.Add(Me.Label25)
         Me.GroupBox0.Controls.Add(Me.GroupBox6)
         Me.GroupBox0.Controls.Add(Me.GroupBox3)
@@ -174,12 +174,12 @@ Partial Class Form1
         Me.Label10.TabIndex = 64
         Me.Label10.Text = "Id Operacion:"
         '
-        'TextBox1
+        'txtUrl
         '
-        Me.TextBox1.Location = New System.Drawing.Point(925, 51)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(378, 20)
-        Me.TextBox1.TabIndex = 61
+        Me.txtUrl.Location = New System.Drawing.Point(925, 51)
+        Me.txtUrl.Name = "txtUrl"
+        Me.txtUrl.Size = New System.Drawing.Size(378, 20)
+        Me.txtUrl.TabIndex = 61
         '
         'Label25
         '
@@ -661,8 +661,8 @@ Partial Class Form1
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Label9)
-        Me.GroupBox1.Controls.Add(Me.Button6)
-        Me.GroupBox1.Controls.Add(Me.DataGridView2)
+        Me.GroupBox1.Controls.Add(Me.cmdAgregar)
+        Me.GroupBox1.Controls.Add(Me.dgvFolios)
         Me.GroupBox1.Controls.Add(Me.Label24)
         Me.GroupBox1.Controls.Add(Me.txtObservaciones)
         Me.GroupBox1.Controls.Add(Me.Label1)
@@ -707,22 +707,22 @@ Partial Class Form1
         Me.Label9.TabIndex = 73
         Me.Label9.Text = "Folios"
         '
-        'Button6
+        'cmdAgregar
         '
-        Me.Button6.Location = New System.Drawing.Point(270, 323)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(58, 23)
-        Me.Button6.TabIndex = 71
-        Me.Button6.Text = "Agregar"
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.cmdAgregar.Location = New System.Drawing.Point(270, 323)
+        Me.cmdAgregar.Name = "cmdAgregar"
+        Me.cmdAgregar.Size = New System.Drawing.Size(58, 23)
+        Me.cmdAgregar.TabIndex = 71
+        Me.cmdAgregar.Text = "Agregar"
+        Me.cmdAgregar.UseVisualStyleBackColor = True
         '
-        'DataGridView2
+        'dgvFolios
         '
-        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(270, 34)
-        Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(249, 283)
-        Me.DataGridView2.TabIndex = 58
+        Me.dgvFolios.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvFolios.Location = New System.Drawing.Point(270, 34)
+        Me.dgvFolios.Name = "dgvFolios"
+        Me.dgvFolios.Size = New System.Drawing.Size(249, 283)
+        Me.dgvFolios.TabIndex = 58
         '
         'Label24
         '
@@ -969,7 +969,7 @@ Partial Class Form1
         Me.GroupBox4.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
-        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvFolios, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -1045,11 +1045,11 @@ Partial Class Form1
     Friend WithEvents txtApaterno As System.Windows.Forms.TextBox
     Friend WithEvents Label42 As System.Windows.Forms.Label
     Friend WithEvents txtNombre As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtUrl As System.Windows.Forms.TextBox
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdAgregar As System.Windows.Forms.Button
+    Friend WithEvents dgvFolios As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents txtIdOperacion As System.Windows.Forms.TextBox
     Friend WithEvents Label10 As System.Windows.Forms.Label

@@ -2,7 +2,7 @@ Public Class Form1
 
     Private dataFolio As DataTable
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub cmdAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAgregar.Click
         'Agregar una nueva fila al datagrid cuando le den click al boton de "Agregar"
         If dataFolio Is Nothing Then
             dataFolio = New DataTable
@@ -71,7 +71,7 @@ Public Class Form1
 
         ' Rebinding on every click also shows the grid when the first add failed but the table was
         ' still created.
-        DataGridView2.DataSource = dataFolio
+        dgvFolios.DataSource = dataFolio
 
     End Sub
 

@@ -8,8 +8,8 @@ Public Class Form1Tests
             f.Show()
             Assert.Equal("Demo", f.Text)
             Assert.True(f.Visible)
-            Assert.True(f.Button6.Visible AndAlso f.cmdGuardar.Visible AndAlso f.DataGridView2.Visible)
-            Assert.Equal("Agregar", f.Button6.Text)
+            Assert.True(f.cmdAgregar.Visible AndAlso f.cmdGuardar.Visible AndAlso f.dgvFolios.Visible)
+            Assert.Equal("Agregar", f.cmdAgregar.Text)
             Assert.Equal("Guardar", f.cmdGuardar.Text)
         End Using
     End Sub
@@ -20,7 +20,7 @@ Public Class Form1Tests
             f.Show()
             Agregar(f, "123456")
             Agregar(f, "456789")
-            Dim tabla = CType(f.DataGridView2.DataSource, DataTable)
+            Dim tabla = CType(f.dgvFolios.DataSource, DataTable)
             Assert.Equal({"123456", "456789"}, tabla.AsEnumerable().Select(Function(r) CStr(r("NumFolio"))))
             Assert.Equal({"123", "456"}, tabla.AsEnumerable().Select(Function(r) CStr(r("Recinto"))))
         End Using
@@ -34,7 +34,7 @@ Public Class Form1Tests
             Agregar(f, "123456")
             Agregar(f, "12")
             Agregar(f, "789012", "")
-            Dim tabla = CType(f.DataGridView2.DataSource, DataTable)
+            Dim tabla = CType(f.dgvFolios.DataSource, DataTable)
             Assert.Equal(1, tabla.Rows.Count)
         End Using
     End Sub
@@ -123,7 +123,7 @@ Public Class Form1Tests
         f.txtNumFolio.Text = numFolio
         f.txtCircuitos.Text = circuitos
         f.txtTrafico.Text = "M"
-        Clic(f, f.Button6)
+        Clic(f, f.cmdAgregar)
     End Sub
 
 End Class
